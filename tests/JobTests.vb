@@ -4,6 +4,9 @@
 Public Class JobTests
     Implements IDisposable
 
+    ' The link that 1 Main St, Springfield to 5 Oak Rd, Dover opens.
+    Private Const Route As String = "browser: http://maps.google.com/maps?q=from%3A+1+Main+St+Springfield+to%3A+5+Oak+Rd+Dover"
+
     Private ReadOnly Forms As PriteRix.My.MyProject.MyForms = PriteRix.My.MyProject.Forms
     Private ReadOnly Main As PriteRix.Form_Main = Forms.Form_Main
 
@@ -83,7 +86,7 @@ Public Class JobTests
 
         Dim link As String = Opened(Sub() form.Button_Get_Directions.PerformClick())
 
-        Assert.Equal("browser: http://maps.google.com/maps?q=from%3A+1+Main+St+Springfield+to%3A+5+Oak+Rd+Dover", link)
+        Assert.Equal(Route, link)
         Assert.False(form.Visible)
     End Sub
 
@@ -101,7 +104,7 @@ Public Class JobTests
         Assert.Same(form.TextBox_Dest_City, form.ActiveControl)
         Dim link As String = Opened(Sub() Send(form.TextBox_Dest_City, "OnKeyDown", enter))
 
-        Assert.Equal("browser: http://maps.google.com/maps?q=from%3A+1+Main+St+Springfield+to%3A+5+Oak+Rd+Dover", link)
+        Assert.Equal(Route, link)
         Assert.False(form.Visible)
     End Sub
 
