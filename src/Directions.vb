@@ -9,7 +9,7 @@ Public Class Directions
         Try
             ' The system close command hides the form instead of closing it, so the typed text
             ' survives.
-            If m.Msg = WM_SYSCOMMAND And m.WParam.ToInt32 = SC_CLOSE Then
+            If m.Msg = WM_SYSCOMMAND And (m.WParam.ToInt32 And &HFFF0) = SC_CLOSE Then
                 About.Close()
                 Me.Visible = False
                 Exit Sub
@@ -75,11 +75,11 @@ Public Class Directions
             tb4 = Replace(tb4, "  ", " ")
         End While
 
-        'replace spaces char with + for internet truncations
-        tb1 = tb1.Replace(" ", "+")
-        tb2 = tb2.Replace(" ", "+")
-        tb3 = tb3.Replace(" ", "+")
-        tb4 = tb4.Replace(" ", "+")
+        'encode each field for the link: spaces become +, and & # ? + are escaped
+        tb1 = System.Net.WebUtility.UrlEncode(tb1)
+        tb2 = System.Net.WebUtility.UrlEncode(tb2)
+        tb3 = System.Net.WebUtility.UrlEncode(tb3)
+        tb4 = System.Net.WebUtility.UrlEncode(tb4)
 
         'declare and define link for google maps directions
         Dim linkme As String

@@ -88,6 +88,12 @@ Public Class JobTests
 
         Assert.Equal(Route, link)
         Assert.False(form.Visible)
+
+        ' An ampersand or hash in a field is encoded, so it cannot cut the query short.
+        form = OpenDirections()
+        Fill(form, "1 Main St & 2nd Ave", "Springfield", "5 Oak Rd #4", "Dover")
+        link = Opened(Sub() form.Button_Get_Directions.PerformClick())
+        Assert.Equal("browser: http://maps.google.com/maps?q=from%3A+1+Main+St+%26+2nd+Ave+Springfield+to%3A+5+Oak+Rd+%234+Dover", link)
     End Sub
 
     <Fact>
