@@ -1,7 +1,7 @@
 Public Class Form_Main
 
 
-    Private Sub Form_About_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form_Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Hiding the form leaves the tray icon as the only visible part.
         Me.Visible = False
         NotifyIcon1.Visible = True
