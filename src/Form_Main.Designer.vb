@@ -23,7 +23,7 @@ Partial Class Form_Main
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form_Main))
         Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.InfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.DirectionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.Label_Main = New System.Windows.Forms.Label
@@ -39,16 +39,16 @@ Partial Class Form_Main
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InfoToolStripMenuItem, Me.AboutToolStripMenuItem, Me.ExitToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DirectionsToolStripMenuItem, Me.AboutToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(143, 70)
         '
-        'InfoToolStripMenuItem
+        'DirectionsToolStripMenuItem
         '
-        Me.InfoToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.InfoToolStripMenuItem.Name = "InfoToolStripMenuItem"
-        Me.InfoToolStripMenuItem.Size = New System.Drawing.Size(142, 22)
-        Me.InfoToolStripMenuItem.Text = "Directions"
+        Me.DirectionsToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DirectionsToolStripMenuItem.Name = "DirectionsToolStripMenuItem"
+        Me.DirectionsToolStripMenuItem.Size = New System.Drawing.Size(142, 22)
+        Me.DirectionsToolStripMenuItem.Text = "Directions"
         '
         'AboutToolStripMenuItem
         '
@@ -96,6 +96,6 @@ Partial Class Form_Main
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label_Main As System.Windows.Forms.Label
-    Friend WithEvents InfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DirectionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

@@ -53,7 +53,7 @@ Public Class Form_Main
 
     End Sub
 
-    Private Sub InfoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoToolStripMenuItem.Click
+    Private Sub DirectionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DirectionsToolStripMenuItem.Click
         Directions.Visible = True
         Directions.BringToFront()
         Directions.Activate()

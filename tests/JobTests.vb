@@ -47,7 +47,7 @@ Public Class JobTests
     End Function
 
     Private Function OpenDirections() As PriteRix.Directions
-        Main.InfoToolStripMenuItem.PerformClick()
+        Main.DirectionsToolStripMenuItem.PerformClick()
         Return Forms.Directions
     End Function
 
