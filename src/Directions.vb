@@ -3,9 +3,8 @@ Public Class Directions
     'override for message interceptions
     'trap "ALT + F4" to just hide (when main form is focused)
     Protected Overrides Sub WndProc(ByRef m As Message)
-        Dim ignore As Exception
         Const WM_SYSCOMMAND As Int32 = 274
-        Dim SC_CLOSE As Int32 = 61536
+        Const SC_CLOSE As Int32 = 61536
         Try
             ' The system close command hides the form instead of closing it, so the typed text
             ' survives.
@@ -17,7 +16,6 @@ Public Class Directions
         Catch ex As Exception
             ' If closing About throws, the message falls through to the base handler and the form
             ' really closes.
-            ignore = ex
         End Try
         ' Every other message must reach the base handler, or the form stops working.
         MyBase.WndProc(m)
