@@ -44,49 +44,49 @@ Public Class Directions
     End Sub
 
     Private Sub Do_Web()
-        Dim tb1 As String
-        Dim tb2 As String
-        Dim tb3 As String
-        Dim tb4 As String
-        tb1 = TextBox_Start_Address.Text
-        tb2 = TextBox_Start_City.Text
-        tb3 = TextBox_Dest_Address.Text
-        tb4 = TextBox_Dest_City.Text
+        Dim startAddress As String
+        Dim startCity As String
+        Dim destAddress As String
+        Dim destCity As String
+        startAddress = TextBox_Start_Address.Text
+        startCity = TextBox_Start_City.Text
+        destAddress = TextBox_Dest_Address.Text
+        destCity = TextBox_Dest_City.Text
 
         'trim leading and trailing spaces
-        tb1 = Trim(tb1)
-        tb2 = Trim(tb2)
-        tb3 = Trim(tb3)
-        tb4 = Trim(tb4)
+        startAddress = Trim(startAddress)
+        startCity = Trim(startCity)
+        destAddress = Trim(destAddress)
+        destCity = Trim(destCity)
 
         'remove multiple spaces back to single space
-        While InStr(1, tb1, "  ") > 0
-            tb1 = Replace(tb1, "  ", " ")
+        While InStr(1, startAddress, "  ") > 0
+            startAddress = Replace(startAddress, "  ", " ")
         End While
-        While InStr(1, tb2, "  ") > 0
-            tb2 = Replace(tb2, "  ", " ")
+        While InStr(1, startCity, "  ") > 0
+            startCity = Replace(startCity, "  ", " ")
         End While
-        While InStr(1, tb3, "  ") > 0
-            tb3 = Replace(tb3, "  ", " ")
+        While InStr(1, destAddress, "  ") > 0
+            destAddress = Replace(destAddress, "  ", " ")
         End While
-        While InStr(1, tb4, "  ") > 0
-            tb4 = Replace(tb4, "  ", " ")
+        While InStr(1, destCity, "  ") > 0
+            destCity = Replace(destCity, "  ", " ")
         End While
 
         'encode each field for the link: spaces become +, and & # ? + are escaped
-        tb1 = System.Net.WebUtility.UrlEncode(tb1)
-        tb2 = System.Net.WebUtility.UrlEncode(tb2)
-        tb3 = System.Net.WebUtility.UrlEncode(tb3)
-        tb4 = System.Net.WebUtility.UrlEncode(tb4)
+        startAddress = System.Net.WebUtility.UrlEncode(startAddress)
+        startCity = System.Net.WebUtility.UrlEncode(startCity)
+        destAddress = System.Net.WebUtility.UrlEncode(destAddress)
+        destCity = System.Net.WebUtility.UrlEncode(destCity)
 
         'declare and define link for google maps directions
         Dim linkme As String
         ' Example: "1 Main St", "Springfield" to "5 Oak Rd", "Dover" gives
         ' q=from%3A+1+Main+St+Springfield+to%3A+5+Oak+Rd+Dover, where %3A is an encoded colon.
-        linkme = "http://maps.google.com/maps?q=from%3A+" & tb1 & "+" & tb2 & "+to%3A+" & tb3 & "+" & tb4
+        linkme = "http://maps.google.com/maps?q=from%3A+" & startAddress & "+" & startCity & "+to%3A+" & destAddress & "+" & destCity
 
         'if missing data, just show standard google maps page
-        If tb2 = "" Or tb4 = "" Then
+        If startCity = "" Or destCity = "" Then
             ' Only the city fields are checked, so blank street fields still produce a route link.
             linkme = "http://maps.google.com/"
         End If
